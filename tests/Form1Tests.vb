@@ -5,23 +5,33 @@ Imports System.Threading
 'One test a job: each of Form1's nine buttons, and the program's start.
 Public Class Form1Tests
 
-    'Shows a new Form1, clicks the button that bears this text, and returns the texts of the message boxes it shows, in order.
-    'A Timer ticks inside each modal box's loop; under Mono a box is an open MessageBoxForm with its text in msgbox_text.
-    Private Shared Function Click(ByVal text As String) As List(Of String)
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
-        Dim texts As New List(Of String)
-        Using form As New Form1, timer As New Windows.Forms.Timer With {.Interval = 20}
+    'Runs act with a Timer that ticks inside its message loops, a modal box's too, and closes each open form that fits;
+    'returns the forms it closed, in order.
+    Private Shared Function ClosedWhile(ByVal act As Action, ByVal fits As Func(Of Form, Boolean)) As List(Of Form)
+        Dim closed As New List(Of Form)
+        Using timer As New Windows.Forms.Timer With {.Interval = 20}
             AddHandler timer.Tick, Sub()
-                                       For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                           texts.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                                           box.Close()
+                                       For Each form As Form In Application.OpenForms.Cast(Of Form).Where(fits).ToList()
+                                           closed.Add(form)
+                                           form.Close()
                                        Next
                                    End Sub
-            form.Show()
             timer.Start()
-            form.Controls.OfType(Of Button).Single(Function(b) b.Text = text).PerformClick()
+            act()
         End Using
-        Return texts
+        Return closed
+    End Function
+
+    'Shows a new Form1, clicks the button that bears this text, and returns the texts of the message boxes it shows, in order
+    '(under Mono a box is a MessageBoxForm with its text in msgbox_text).
+    Private Shared Function Click(ByVal text As String) As List(Of String)
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Using form As New Form1
+            form.Show()
+            Dim boxes = ClosedWhile(Sub() form.Controls.OfType(Of Button).Single(Function(b) b.Text = text).PerformClick(),
+                                    Function(f) f.GetType().Name = "MessageBoxForm")
+            Return boxes.Select(Function(box) CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))).ToList()
+        End Using
     End Function
 
     <Fact>
@@ -76,21 +86,12 @@ Public Class Form1Tests
     'The program's own entry point, as the built exe runs it: Form1 is the main window, and closing it ends the run.
     <Fact>
     Public Sub StartRunsForm1UntilItCloses()
-        Dim main As Type = Nothing
-        Dim run As New Thread(Sub()
-                                  Using timer As New Windows.Forms.Timer With {.Interval = 100}
-                                      AddHandler timer.Tick, Sub()
-                                                                 Dim form = Application.OpenForms(0)
-                                                                 main = form.GetType()
-                                                                 form.Close()
-                                                             End Sub
-                                      timer.Start()
-                                      GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
-                                  End Using
-                              End Sub)
+        Dim closed As List(Of Form) = Nothing
+        Dim run As New Thread(Sub() closed = ClosedWhile(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}),
+                                                         Function(f) True))
         run.Start()
         Assert.True(run.Join(30000), "the run did not end when Form1 closed")
-        Assert.Equal(GetType(Form1), main)
+        Assert.Equal(GetType(Form1), closed(0).GetType())
     End Sub
 
 End Class
